@@ -1,0 +1,175 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMain
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents KryptonManager As ComponentFactory.Krypton.Toolkit.KryptonManager
+    Friend WithEvents kpPallete As ComponentFactory.Krypton.Toolkit.KryptonPalette
+    Friend WithEvents msMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsmiMostrar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiGasesNobres As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiNaoMetais As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiSemimetais As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiAjuda As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents kpBack As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents khp4 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp3 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp2 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp1 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg6 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg5 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg4 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg3 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg2 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg1 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp7_2 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp6_2 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp7 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp6 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khp5 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg18 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg17 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg16 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg15 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg14 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg13 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg12 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg11 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg10 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg9 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg8 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents khg7 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents kbTh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbLr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbFm As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbMd As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbEs As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCf As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbBk As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPu As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCm As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAm As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAc As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNp As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbU As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbLu As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbEr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbYb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTm As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbHo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbDy As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSm As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbGd As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbEu As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbLa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPm As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNd As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbActinids As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbLanthanids As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAt As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbI As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbBr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbXe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbKr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCl As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbS As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbP As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSi As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAl As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbB As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbF As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbO As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbN As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbC As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTl As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbBi As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbIn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbHg As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCd As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbZn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAu As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAg As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCu As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbAs As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbGe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbGa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPt As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbPd As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbBh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbIr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbHs As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbOs As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRu As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTc As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRf As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbHf As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbBe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSg As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbW As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbMo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNi As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbDb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbV As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbMg As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbBa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbZr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbTi As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbFe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbY As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbSc As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbMn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbFr As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbCs As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRb As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbK As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbNa As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbLi As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbH As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tsmiActinideos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiLantanideos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiMetaisAlcalinos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiMetaisAlcalinoTerrosos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiMetaisDeTransicao As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiWebSite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents kbHe As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ttTip As System.Windows.Forms.ToolTip
+    Friend WithEvents kbMt As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbDs As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents kbRg As ComponentFactory.Krypton.Toolkit.KryptonButton
+End Class
