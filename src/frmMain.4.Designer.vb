@@ -5,5 +5,15 @@ Partial Class frmMain
     Public Sub New()
         InitializeComponent()
     End Sub
+
+    'O procedimento do Windows Form Designer está dividido em cinco partes, executadas por ordem.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        InitializeComponentPart1()
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
 #End Region
 End Class

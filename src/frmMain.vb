@@ -339,6 +339,9 @@ Partial Public Class frmMain
         'ttTip
         '
         Me.ttTip.AutomaticDelay = 0
+        ' AutomaticDelay = 0 also sets AutoPopDelay to 0, which Mono's ToolTip refuses with an
+        ' exception once a tip is shown; the tip stays for the usual five seconds instead.
+        Me.ttTip.AutoPopDelay = 5000
         Me.ttTip.ShowAlways = True
         '
         'frmMain
