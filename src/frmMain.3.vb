@@ -4,7 +4,7 @@ Partial Public Class frmMain
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     ''' <summary>
-    ''' Shows or hides the 42 buttons listed here as one group. Visibility is copied from the menu
+    ''' Shows or hides the 45 buttons listed here as one group. Visibility is copied from the menu
     ''' item's Checked state rather than flipped, so the buttons follow the check mark. If Checked
     ''' has not changed since the last click, another click leaves the buttons as they are.
     ''' </summary>
@@ -54,6 +54,9 @@ Partial Public Class frmMain
         kbSg.Visible = tsmiMetaisDeTransicao.Checked
         kbBh.Visible = tsmiMetaisDeTransicao.Checked
         kbHs.Visible = tsmiMetaisDeTransicao.Checked
+        kbMt.Visible = tsmiMetaisDeTransicao.Checked
+        kbDs.Visible = tsmiMetaisDeTransicao.Checked
+        kbRg.Visible = tsmiMetaisDeTransicao.Checked
         kbCn.Visible = tsmiMetaisDeTransicao.Checked
     End Sub
 
@@ -538,8 +541,8 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' kbMt, kbDs and kbRg (109 to 111) are in none of the toggle lists, so they stay visible while
-    ''' the buttons around them are hidden.
+    ''' kbMt, kbDs and kbRg (109 to 111) are in the transition-metal list, so they are hidden and
+    ''' shown with the buttons around them.
     ''' </summary>
     Private Sub kbMt_Click(sender As System.Object, e As System.EventArgs) Handles kbMt.Click
         CallDataForm(109)
