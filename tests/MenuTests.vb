@@ -45,8 +45,9 @@ Public Class MenuTests
             ClickAndInspect(Of frmAbout)(AddressOf MenuItem(main, "tsmiAbout").PerformClick,
                 Sub(about)
                     Assert.Contains("112 elementos", Find(Of KryptonRichTextBox)(about, "KryptonRichTextBox1").Text)
-                    Assert.Equal("Tabela Periódica", Find(Of KryptonHeaderGroup)(about, "KryptonHeaderGroup1").ValuesPrimary.Heading)
-                    Assert.Equal(5, about.Controls.Find("KryptonHeaderGroup1", True).Single().Controls.OfType(Of KryptonPanel)().Single().Controls.OfType(Of KryptonLinkLabel)().Count())
+                    Dim header As KryptonHeaderGroup = Find(Of KryptonHeaderGroup)(about, "KryptonHeaderGroup1")
+                    Assert.Equal("Tabela Periódica", header.ValuesPrimary.Heading)
+                    Assert.Equal(5, header.Panel.Controls.OfType(Of KryptonLinkLabel)().Count())
                 End Sub)
         End Using
     End Sub

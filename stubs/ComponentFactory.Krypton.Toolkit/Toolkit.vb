@@ -189,8 +189,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     ''' <summary>A header docked at the top, over Panel, which holds the group's controls.</summary>
     Public Class KryptonHeaderGroup
-        Inherits Control
-        Implements ISupportInitialize
+        Inherits KryptonPanel
 
         Private ReadOnly _header As New KryptonHeader With {.Dock = DockStyle.Top, .Height = 30}
 
@@ -219,12 +218,6 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Return _header.Values
             End Get
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class KryptonLabel
