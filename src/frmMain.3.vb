@@ -325,8 +325,8 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' kbLa through kbLu (57 to 71) are in none of the three toggle lists, so they stay visible
-    ''' whichever menu items are unchecked.
+    ''' kbLa through kbLu (57 to 71) are in none of the three toggle lists, so those menus never
+    ''' hide them; only Lantanídeos does.
     ''' </summary>
     Private Sub kbLa_Click(sender As System.Object, e As System.EventArgs) Handles kbLa.Click
         CallDataForm(57)
