@@ -1,4 +1,3 @@
-Imports Elements
 Imports System.Data.Sql
 Imports System.Diagnostics
 Imports System.Data.SqlClient
