@@ -102,9 +102,9 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
 
         Function Align(horizontal As PaletteRelativeAlign, vertical As PaletteRelativeAlign) As TextFormatFlags
-            Dim flags() As TextFormatFlags = {TextFormatFlags.Left, TextFormatFlags.HorizontalCenter, TextFormatFlags.Right}
-            Dim rows() As TextFormatFlags = {TextFormatFlags.Top, TextFormatFlags.VerticalCenter, TextFormatFlags.Bottom}
-            Return flags(horizontal) Or rows(vertical) Or TextFormatFlags.SingleLine
+            Dim horizontalFlags() As TextFormatFlags = {TextFormatFlags.Left, TextFormatFlags.HorizontalCenter, TextFormatFlags.Right}
+            Dim verticalFlags() As TextFormatFlags = {TextFormatFlags.Top, TextFormatFlags.VerticalCenter, TextFormatFlags.Bottom}
+            Return horizontalFlags(horizontal) Or verticalFlags(vertical) Or TextFormatFlags.SingleLine
         End Function
 
     End Module
